@@ -1,4 +1,4 @@
-Public Class FrmProg
+Partial Public Class FrmProg
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 

@@ -353,7 +353,7 @@ err_Click2:
         System.Diagnostics.Process.Start("http://www.vendor.example/rus/")
     End Sub
 
-    Private Sub frmRC_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmRC_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Resize
         ' Minimizing sends the window to the tray instead. The state is reset first, so showing it
         ' later gives a normal window, not a minimized one.
         If WindowState = FormWindowState.Minimized Then

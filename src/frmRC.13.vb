@@ -11,7 +11,6 @@ Partial Public Class frmRC
     Const Dop2_R4 = " 10 11 12 13 14 15 16 17 18 19 20 21 22 23 24 26 27 28 30 31 33 34 36 38 40 42 44 46 48 51 53 56 59 61 64 68 71 75 78 82 86 90 95 "
     Const Dop1_R4 = " 10 11 12 13 14 15 16 17 18 19 20 21 22 23 24 25 26 27 28 29 30 31 32 33 34 35 36 37 38 39 40 41 42 43 44 45 46 47 48 49 51 52 53 54 56 57 59 60 61 63 64 66 68 69 71 73 75 76 78 80 82 84 86 88 90 93 95 97 "
     'МОЯ Dim & Def *****************************************
-    Dim R
     Dim ZnakSMD1 As String
     Dim ZnakSMD2 As String
     Dim ZnakSMD3 As String
@@ -19,6 +18,11 @@ Partial Public Class frmRC
     Dim ZnakiSMD As String
     Dim mantis As Integer
     Dim Lmant As Integer
+    ''' <summary>
+    ''' The index chosen in CboSMD3, and the nominal as text in ButMarkPoNomSMD_Click.
+    ''' </summary>
+    Dim selCboSMD3 As Integer
+    Dim cif As String
 
     Private Sub CboSMD4_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles CboSMD4.KeyPress
 

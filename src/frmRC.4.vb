@@ -4,6 +4,11 @@ Partial Public Class frmRC
 #Region "Один вариант"
 #Region "5 полос"
     ''' <summary>
+    ''' The table character next to a match, read by the searches below.
+    ''' </summary>
+    Dim vr As String
+
+    ''' <summary>
     ''' Marks every colour found just before a match of Cifr2 in table d, but only where the
     ''' character two places after the match is a space.
     ''' </summary>

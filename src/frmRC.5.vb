@@ -5,21 +5,21 @@ Partial Public Class frmRC
     ''' Fields declared without As are Object and late-bound. Rezult holds first a search pattern
     ''' and then a three-character table entry, and R is that entry times Mno.
     ''' </summary>
-    Dim MyPos As Integer, n As Integer, Cifr1, Cifr2, Cifr3, Mno As Object, MnoNet As Boolean, U, R, Rezult, d$, Cv, drob, edIzm$, tks$
+    Dim MyPos As Integer, n As Integer, Cifr1, Cifr2, Cifr3, Cifr4, Mno As Object, MnoNet As Boolean, U, R, Rezult, d$, Cv, drob, edIzm$, tks$
     Const Msg5 As String = " Проверка результата: каждой группе допуска (метка 5) согласно ГОСТ 2825-67 соответствуют только вполне определённые номиналы резисторов, сведённые в таблицу, находящуюся в памяти программы. Проверка номинала, полученного в результате вычислений по указанным Вами меткам, показала, что он не соответствует указанному цвету 5-й метки." + vbCrLf +
     "* Возможно, что цвета какой-то метки были указаны не правильно или неверно было выбрано начало отсчёта - метка 1." + vbCrLf +
     "* Попробуйте внимательнее рассмотреть цвета меток на детали и повторить попытку."
     Const Msg5_Poisk As String = vbCrLf + "Проверка результата: номиналов, соответствующих указанным меткам не найдено. Предлагается изменить цвета каких-либо меток и повторить попытку вычисления."
 
-    Private Sub frmRC_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub frmRC_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         My.Settings.Save()
         If Me.WindowState = FormWindowState.Minimized Then Me.WindowState = FormWindowState.Normal
         Application.Exit()
     End Sub
-    Private Sub frmRC_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub frmRC_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.F1 Then Help.ShowHelp(Me, HelpProvider1.HelpNamespace)
     End Sub
-    Private Sub frmRC_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmRC_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         RC_Load = True
         Call Clean()
         Me.Size = New Point(579, 470)

@@ -3,6 +3,14 @@ Partial Public Class frmRC
 
 #Region "!!!Выбор обозначения - Метки маркировки!!!"
     ''' <summary>
+    ''' The band (0 to 5) that Cmd1 to Cmd6 chose, and the parts of the pictured body that
+    ''' PicCe1_Paint fills with the colours ClickMetka stores or erases through the del flags.
+    ''' </summary>
+    Dim nMet As Integer
+    Dim delG, delKrug, delPolosa, delKorpus As Boolean
+    Dim colKorpus, colKrug, colPolosa, colGolova As Color
+
+    ''' <summary>
     ''' Applies one band choice. nMet picks the band (0 to 5), selDetal picks the part type (0
     ''' to 9), c is the band colour and nLabel6 is the colour index. Index 10 is the "no band"
     ''' choice (code 77). Both parameters are Object, so the comparisons and BackColor
