@@ -14,7 +14,9 @@ Partial Public Class frmRC
     Private Sub frmRC_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         My.Settings.Save()
         If Me.WindowState = FormWindowState.Minimized Then Me.WindowState = FormWindowState.Normal
-        Application.Exit()
+        ' Mono's Application.Exit raises FormClosing on this form again; exiting once more from
+        ' there would recurse until the stack overflows.
+        If e.CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
     End Sub
     Private Sub frmRC_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.F1 Then Help.ShowHelp(Me, HelpProvider1.HelpNamespace)
