@@ -34,6 +34,7 @@ Public Class AboutTests
         Assert.That(about.Visible, [Is].True)
         Assert.That(about.Text, [Is].EqualTo("Ошибка"))
         StringAssert.Contains("не соответствует указанному цвету 4-й метки", about.TextBoxDescription.Text)
+        StringAssert.Contains("Проверка результата: предлагается изменить цвета", f.TxtStatus.Text)
         about.OKButton.PerformClick()
         Assert.That(about.Visible, [Is].False)
         f.ОПрограммеToolStripMenuItem1.PerformClick()
