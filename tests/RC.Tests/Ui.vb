@@ -20,6 +20,8 @@ Module Ui
     End Function
 
     Function MainForm(ByVal partType As Integer) As RC.frmRC
+        ' As at the program's start: the form is being loaded until its Load ends.
+        RC.ModCommon.RC_Load = True
         Dim f As New RC.frmRC
         f.Show()
         Application.DoEvents()
