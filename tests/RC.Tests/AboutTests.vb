@@ -21,7 +21,7 @@ Public Class AboutTests
         f.ОПрограммеToolStripMenuItem.PerformClick()
         Assert.That(about.Visible, [Is].True)
         Assert.That(about.Text, [Is].EqualTo("О программе"))
-        StringAssert.StartsWith("RC" & vbCrLf & "Версия 1.0.0.0", about.TextBoxDescription.Text)
+        StringAssert.StartsWith("RC-color" & vbCrLf & "Версия 1.0.0.0", about.TextBoxDescription.Text)
         StringAssert.Contains("Определение номинала", about.TextBoxDescription.Text)
         f.ОПрограммеToolStripMenuItem.PerformClick()
         Assert.That(about.Visible, [Is].False)
@@ -39,6 +39,6 @@ Public Class AboutTests
         Assert.That(about.Visible, [Is].False)
         f.ОПрограммеToolStripMenuItem1.PerformClick()
         Assert.That(about.Text, [Is].EqualTo("О программе"))
-        StringAssert.StartsWith("RC", about.TextBoxDescription.Text)
+        StringAssert.StartsWith("RC-color", about.TextBoxDescription.Text)
     End Sub
 End Class

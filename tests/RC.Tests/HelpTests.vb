@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 <TestFixture>
 Public Class HelpTests
 

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Drives the forms as a user does: clicks and keys go through the controls' own events.
 ''' </summary>
