@@ -1,7 +1,7 @@
 <TestFixture>
 Public Class HelpTests
+    Inherits MainFormTests
 
-    Private f As RC.frmRC
     Private log As String
 
     <SetUp>
@@ -12,8 +12,7 @@ Public Class HelpTests
     End Sub
 
     <TearDown>
-    Public Sub CloseForm()
-        f.Dispose()
+    Public Sub DeleteLog()
         IO.File.Delete(log)
     End Sub
 

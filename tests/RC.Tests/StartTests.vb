@@ -29,9 +29,7 @@ Public Class StartTests
 
     <Test>
     Public Sub ClosingTheMainFormReturns()
-        Dim f As New RC.frmRC
-        f.Show()
-        Application.DoEvents()
+        Dim f = MainForm(1)
         f.Close()
         Assert.That(f.IsDisposed, [Is].True)
     End Sub
