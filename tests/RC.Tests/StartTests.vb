@@ -4,6 +4,7 @@ Public Class StartTests
     <Test>
     Public Sub MainFormLoadsWithSavedPartType()
         RC.My.MySettings.Default.SelectDetal = "3"
+        RC.ModCommon.RC_Load = True
         Dim f = RC.My.MyProject.Forms.frmRC
         f.Show()
         Application.DoEvents()
