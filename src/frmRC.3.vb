@@ -740,7 +740,7 @@ Partial Public Class frmRC
         d = DOP05                               '5u stroku Dop04,5
         Cmd5.ForeColor = Color.Red              '3 umenshi vsi dopuski dlya pidgonky Zmist5-o4nocti...
 
-        c = Label6_11.BackColor
+        c = Label6_5.BackColor
         Label5_4.Visible = True                 '0,5% Also vo vsex Label5_3 vvodit Dopusk..
         Label5_4.BackColor = c
         LblR_4.Text = "0,5%"

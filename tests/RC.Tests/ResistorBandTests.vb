@@ -88,6 +88,7 @@ Public Class ResistorBandTests
         ' 470 and 475 of the 0,5% table.
         Assert.That(VisibleColours(), [Is].EqualTo({0, 5}))
         Assert.That(f.LblR_4.Text, [Is].EqualTo("0,5%"))
+        Assert.That(f.Label5_4.BackColor, [Is].EqualTo(f.Label6_5.BackColor))
         f.ChkGost.Checked = False
     End Sub
 
