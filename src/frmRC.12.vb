@@ -429,6 +429,7 @@ L0:
                     finoy = 63
                 End If
                 e.Graphics.FillRectangle(sol_k, ficox, ficoy, finox, finoy)
+                sol_k.Dispose()
             End If
             If Cmd3.ForeColor <> CmdR.ForeColor Then
                 sol_g = New SolidBrush(colGolova)
@@ -447,6 +448,7 @@ L0:
                 ' from (4,1). A sweep of -180 from 0 fills its upper half, spanning y 1 to about
                 ' 39.5, so the head ends just above the body at y 41.
                 e.Graphics.FillPie(sol_g, ficox, ficoy, finoy, finox, start_angle, sweep_angle)
+                sol_g.Dispose()
             End If
             If Cmd2.ForeColor <> CmdR.ForeColor Then
                 sol_kr = New SolidBrush(colKrug)
@@ -464,6 +466,7 @@ L0:
                 ' Painted last so the circle, spanning 23 to 53 across and 25 to 55 down, sits on
                 ' top of the head and body it overlaps.
                 e.Graphics.FillPie(sol_kr, ficox, ficoy, finoy, finox, start_angle, sweep_angle)
+                sol_kr.Dispose()
             End If
         End If
 
@@ -483,6 +486,7 @@ L0:
                 start_angle = 0
                 sweep_angle = -180
                 e.Graphics.FillPie(sol_g, ficox, ficoy, finoy, finox, start_angle, sweep_angle)
+                sol_g.Dispose()
             End If
             If Cmd1.ForeColor <> CmdR.ForeColor Then
                 sol_k = New SolidBrush(colKorpus)
@@ -496,6 +500,7 @@ L0:
                     finoy = 63
                 End If
                 e.Graphics.FillRectangle(sol_k, ficox, ficoy, finox, finoy)
+                sol_k.Dispose()
             End If
             If Cmd2.ForeColor <> CmdR.ForeColor Then
                 Dim col_sol As SolidBrush = New SolidBrush(colPolosa)
@@ -511,6 +516,7 @@ L0:
                 ' The stripe covers y 28 to 43 and is painted after the head and body, so it
                 ' overlays the head's lower part and the body's top edge at y 41.
                 e.Graphics.FillRectangle(col_sol, kor_x, kor_y, col_y, col_x)
+                col_sol.Dispose()
             End If
             If Cmd3.ForeColor <> CmdR.ForeColor Then
                 sol_kr = New SolidBrush(colKrug)
@@ -526,6 +532,7 @@ L0:
                 start_angle = 0
                 sweep_angle = 360
                 e.Graphics.FillPie(sol_kr, ficox, ficoy, finox, finoy, start_angle, sweep_angle)
+                sol_kr.Dispose()
             End If
         End If
 
@@ -670,7 +677,7 @@ L0:
             e.KeyChar = Only_NumberA_F(e.KeyChar, "1234567890R")
         End If
         If selSMD = 1 Then
-            e.KeyChar = Only_NumberA_F(e.KeyChar, "1234567890SRABCDEFXY")
+            e.KeyChar = Only_NumberA_F(e.KeyChar, "1234567890SRABCDEFXYHZ")
         End If
     End Sub
 

@@ -45,7 +45,7 @@ Partial Public Class frmRC
         MyPos = InStr(1, cif, ",", CompareMethod.Text)
         ' A whole value with a nonzero fourth digit needs four significant digits; 4700 passes,
         ' 4701 is rejected.
-        If lcif >= 4 AndAlso (Cifr4 > 0 And MyPos = 0) Then
+        If lcif >= 4 AndAlso MyPos = 0 AndAlso Cifr4 > 0 Then
             Rezult = "Все 4 знака - значащие цифры, такая точность номинала не поддерживается."
             GoTo met_1
         End If
@@ -55,6 +55,7 @@ Partial Public Class frmRC
         ' below depends on.
         If MyPos = 2 Then var = CInt(" " & Cifr1 & Cifr3 & Cifr4) : lcif = 1 'Запятая между 1-й и 2-й цифрой.
         If MyPos = 3 Then var = CInt(" " & Cifr1 & Cifr2 & Cifr4) : lcif = 2 'Запятая между 2-й и 3-й цифрой.
+        If MyPos = 4 Then var = CInt(" " & Cifr1 & Cifr2 & Cifr3) : lcif = 3
 
         ' InStr matches a substring, so the value counts as present if its digits appear anywhere
         ' in a table string.
@@ -90,14 +91,15 @@ Partial Public Class frmRC
         If CDbl(cif) < 1000 Then
             MyPos = InStr(1, cif, ",", CompareMethod.Text) 'Помещаем номер позиции символа разделителя целой и дробной части запятая (,) в переменную MyPos.
             If MyPos > 0 Then
-                ' For example, 0,47 gives "R47 или R470 или 0R470" and 4,7 gives "4R7".
+                ' For example, 0,47 gives "R47 или R470 или 0R470", 4,7 gives "4R7" and 124,5 gives
+                ' "124R".
                 If Cifr1 = "0" And Cifr2 = "," Then Rezult = "R" & Cifr3 & Cifr4 & " или R" & Cifr3 & Cifr4 & "0" & " или " & "0R" & Cifr3 & Cifr4 & "0"
                 If Cifr1 > "0" And Cifr2 = "," Then Rezult = Cifr1 & "R" & Cifr3 & Cifr4
                 If Cifr3 = "," Then Rezult = Cifr1 & Cifr2 & "R" & Cifr4
-                If Cifr4 = "," Then Rezult = Cifr1 & Cifr2 & Cifr4 & "R"
+                If Cifr4 = "," Then Rezult = Cifr1 & Cifr2 & Cifr3 & "R"
             Else
                 If CDbl(cif) = 0 Then
-                    Rezult = Rezult & " или 0" & " или 00"
+                    Rezult = "000" & " или 0" & " или 00"
                     GoTo met_1
                 End If
                 ' For example, 47 gives "47R или 470", 470 gives "470R или 471 или 4700", and 475

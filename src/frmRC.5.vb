@@ -101,7 +101,7 @@ SR5_010:    Rezult = Mid(d, MyPos + 2, 1)
                 TxtR.Text = TxtR.Text & vbCrLf
             End If
             Rezult = Cifr2
-            MyPos = InStr(MyPos + 2, d, Rezult, CompareMethod.Text)
+            MyPos = InStr(MyPos + 1, d, Rezult, CompareMethod.Text)
             If MyPos > 0 Then GoTo SR5_010
             ' Hits that fail the middle-digit check produce no dialog. Only the status text
             ' reports that nothing was found.

@@ -116,10 +116,10 @@ Partial Public Class frmRC
                     Stepen = Mid(ZnakiSMD, 4)
                     If selSMD = 2 Then
                         ' When selSMD is 2, exponents below 7 other than 0 are lowered by one
-                        ' before the power of ten is applied, so 1002 gives 100 * 10^1 = 1000.
-                        ' Digits 7 to 9 use the fixed scales below instead.
+                        ' before the power of ten is applied, so 1002 gives 100 * 10^1 = 1000 and
+                        ' 1001 gives 100. Digits 0 and 7 to 9 use the fixed scales below instead.
                         If Stepen < 7 And Stepen <> 0 Then Stepen = Stepen - 1
-                        If Stepen = 0 Then
+                        If ZnakSMD4 = "0" Then
                             R = ("0,0" & ZnakSMD1 & ZnakSMD2 & ZnakSMD3) * 1
                             GoTo 222
                         End If
@@ -152,16 +152,15 @@ Partial Public Class frmRC
                     Exit Sub
                 End If
                 mantis = ZnakSMD1 & ZnakSMD2
-                ' A code over 96 stops the calculation, unlike the size warnings above.
-                If mantis > 96 Then
-                    MsgBox("Возможно, Вы ошиблись при вводе, т.к. автором при написании программы в справочных материалах по этому типу резисторов были найдены сведения, что цифровой код не должен превышать 96.", MsgBoxStyle.SystemModal + MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "RC-color")
+                ' A code over 96 or 00 stops the calculation, unlike the size warnings above.
+                If mantis > 96 Or mantis = 0 Then
+                    MsgBox("Возможно, Вы ошиблись при вводе, т.к. автором при написании программы в справочных материалах по этому типу резисторов были найдены сведения, что цифровой код должен быть от 01 до 96.", MsgBoxStyle.SystemModal + MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "RC-color")
                     Label8.Text = ""
                     Exit Sub
                 End If
                 ' Dop1 is read as fixed 4-character slots, with the 3-digit value in the last
                 ' three characters of each slot. Code 01 reads from character 2 and code 96 from
-                ' character 382. Code 00 would give a start of -2, which Mid rejects, so only 01
-                ' to 96 work here.
+                ' character 382.
                 Rezult = Mid(Dop1, mantis * 4 - 2, 3)
                 ' The remap writes back to selCboSMD3 itself, so the new value remains after this
                 ' call. The resulting powers are: indices 0 to 7 give 10^-2 to 10^5, 8 gives
@@ -346,7 +345,7 @@ Partial Public Class frmRC
             End If
 
             ' Each of the three range branches sets the missing band to its low and high value (1
-            ' and 9, 0 and 9, or 1 and 9). It then restores 77 and exits.
+            ' and 9, 0 and 9, or 0 and 9). It then restores 77 and exits.
             If Cifr1 = 77 And Cifr2 <> 77 And Cifr3 <> 77 And Dopusk = "" Then
                 TxtStatus.Text = "Нет 5-й метки (допуск, %) - программа способна вычислить только диапазон возможных значений."
                 TxtR.Text = "От "
@@ -395,7 +394,7 @@ Partial Public Class frmRC
             If Cifr3 = 77 And Cifr1 <> 77 And Cifr2 <> 77 And Dopusk = "" Then
                 TxtStatus.Text = "Нет 5-й метки (допуск, %) - программа способна вычислить только диапазон возможных значений."
                 TxtR.Text = "От "
-                Cifr3 = 1
+                Cifr3 = 0
                 Rezult = Cifr1 * 10
                 Rezult = Rezult + Cifr2
                 Rezult = Rezult * 10

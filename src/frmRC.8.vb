@@ -37,7 +37,7 @@ Partial Public Class frmRC
     Private Const Dop2 As String = " 100 105 110 115 121 127 133 140 147 154 162 169 178 187 196 205 215 226 237 249 261 274 287 301 316 332 348 365 383 402 422 442 464 487 511 536 562 590 619 649 681 715 750 787 825 866 909 953 "
     Private Const Dop1 As String = " 100 102 105 107 110 113 115 118 121 124 127 130 133 137 140 143 147 150 154 158 162 165 169 174 178 182 187 191 196 200 205 210 215 221 226 232 237 243 249 255 261 267 274 280 287 294 301 309 316 324 332 340 348 357 365 374 383 392 402 412 422 432 442 453 464 475 487 499 511 523 536 549 562 576 590 604 619 634 649 665 681 698 715 732 750 768 787 806 825 845 866 887 909 931 953 976 "
 
-    Private Const DOP05 As String = " 100 101 102 104 105 106 107 109 110 111 113 114 115 117 118 120 121 123 124 126 127 129 130 132 133 135 137 138 140 142 143 145 147 149 150 152 154 156 158 160 162 164 165 167 169 172 174 176 178 180 182 184 187 189 191 193 196 198 200 203 205 208 210 213 215 218 221 223 226 229 232 234 237 240 243 246 249 252 255 258 261 264 267 271 274 277 280 284 287 291 294 298 301 305 309 312 316 320 324 328 332 336 340 344 348 352 357 361 365 370 374 379 383 388 392 397 402 407 412 417 422 427 432 437 442 448 453 459 464 470 475 481 487 493 499 506 511 517 523 530 536 542 549 556 562 569 576 583 590 597 604 612 619 626 634 642 649 657 665 673 681 690 698 706 715 723 732 741 750 759 768 777 787 796 806 816 825 835 845 856 866 876 887 898 909 920 931 942 953 965 976 988 "
+    Private Const DOP05 As String = " 100 101 102 104 105 106 107 109 110 111 113 114 115 117 118 120 121 123 124 126 127 129 130 132 133 135 137 138 140 142 143 145 147 149 150 152 154 156 158 160 162 164 165 167 169 172 174 176 178 180 182 184 187 189 191 193 196 198 200 203 205 208 210 213 215 218 221 223 226 229 232 234 237 240 243 246 249 252 255 258 261 264 267 271 274 277 280 284 287 291 294 298 301 305 309 312 316 320 324 328 332 336 340 344 348 352 357 361 365 370 374 379 383 388 392 397 402 407 412 417 422 427 432 437 442 448 453 459 464 470 475 481 487 493 499 505 511 517 523 530 536 542 549 556 562 569 576 583 590 597 604 612 619 626 634 642 649 657 665 673 681 690 698 706 715 723 732 741 750 759 768 777 787 796 806 816 825 835 845 856 866 876 887 898 909 920 931 942 953 965 976 988 "
 
 #End Region
 
@@ -93,13 +93,11 @@ Partial Public Class frmRC
                 If selDetal = 2 Or selDetal = 3 Or selDetal = 9 Then
                     FrmAbout.TextBoxDescription.Text = Msg5
                 End If
-                ' In this branch selDetal 5 gets the fit message and no dialog, even when the
-                ' lookup failed.
+                ' selDetal 5 gets MsgCe, as in the 5% and 10% branches.
                 If selDetal = 5 Then
-                    TxtStatus.Text = TxtStatus.Text & MsgYes
-                Else
-                    FrmAbout.Visible = True
+                    FrmAbout.TextBoxDescription.Text = MsgCe
                 End If
+                FrmAbout.Visible = True
             Else
                 TxtStatus.Text = TxtStatus.Text & MsgYes
                 Exit Sub
@@ -129,10 +127,9 @@ Partial Public Class frmRC
                     FrmAbout.TextBoxDescription.Text = Msg4
                 End If
                 If selDetal = 5 Then
-                    TxtStatus.Text = TxtStatus.Text & MsgYes
-                Else
-                    FrmAbout.Visible = True
+                    FrmAbout.TextBoxDescription.Text = MsgCe
                 End If
+                FrmAbout.Visible = True
             Else
                 TxtStatus.Text = TxtStatus.Text & MsgYes
                 Exit Sub
@@ -155,10 +152,9 @@ Partial Public Class frmRC
                     FrmAbout.TextBoxDescription.Text = Msg4
                 End If
                 If selDetal = 5 Then
-                    TxtStatus.Text = TxtStatus.Text & MsgYes
-                Else
-                    FrmAbout.Visible = True
+                    FrmAbout.TextBoxDescription.Text = MsgCe
                 End If
+                FrmAbout.Visible = True
             Else
                 TxtStatus.Text = TxtStatus.Text & MsgYes
                 Exit Sub
@@ -180,8 +176,8 @@ Partial Public Class frmRC
                 If selDetal = 1 Or selDetal = 4 Or selDetal = 8 Then
                     FrmAbout.TextBoxDescription.Text = Msg4
                 End If
-                ' From 5% on, selDetal 5 gets MsgCe and the dialog is always shown, unlike the
-                ' 0,5%–2% branches.
+                ' selDetal 5 gets MsgCe and the dialog is always shown, as in the 0,5%–2%
+                ' branches.
                 If selDetal = 5 Then
                     FrmAbout.TextBoxDescription.Text = MsgCe
                 End If

@@ -70,6 +70,16 @@ Public Class ResistorBandTests
         Bands(f, f.Cmd1, f.Label6_4, f.Cmd2, f.Label6_7, f.Cmd5, f.Label6_1)
         f.CmdR.PerformClick()
         Assert.That(f.TxtR.Text, [Is].EqualTo("475x10^n Ом  1%"))
+        ' Only the second digit: 110, whose first digit is also 1, is listed too.
+        f.BtnClear.PerformClick()
+        Bands(f, f.Cmd2, f.Label6_1, f.Cmd5, f.Label6_11)
+        f.CmdR.PerformClick()
+        StringAssert.StartsWith("110x10^n Ом  5%", f.TxtR.Text)
+        ' No third digit and no tolerance: the range starts at 0.
+        f.BtnClear.PerformClick()
+        Bands(f, f.Cmd1, f.Label6_4, f.Cmd2, f.Label6_7, f.Cmd4, f.Label6_1)
+        f.CmdR.PerformClick()
+        StringAssert.StartsWith("От 4,7 кОм", f.TxtR.Text)
     End Sub
 
     <Test>

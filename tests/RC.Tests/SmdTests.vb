@@ -42,6 +42,10 @@ Public Class SmdTests
     Public Sub NominalGivesMarkings()
         Assert.That(Marking("4,7", "кОм"), [Is].EqualTo("472 или 4701"))
         Assert.That(Marking("49,9", "Ом"), [Is].EqualTo("49R9 или 68S или 68X"))
+        ' Three digits before the comma: the fraction is dropped, not misread.
+        Dim fractional As String = Nothing
+        Assert.That(MessageBoxCaption(Sub() fractional = Marking("124,5", "Ом")), [Is].Null)
+        Assert.That(fractional, [Is].EqualTo("124R или 10A"))
         Assert.That(f.GrpOprMarkPoNomSMD.Visible, [Is].True)
     End Sub
 
@@ -86,6 +90,7 @@ Public Class SmdTests
         Assert.That(Nominal(2, 4, 7, 8), [Is].EqualTo("4,7 Ом (1% или 5% или 10%)"))
         Assert.That(Nominal(2, 4, 7, 9), [Is].EqualTo("47 Ом (1% или 5% или 10%)"))
         Assert.That(Nominal(2, 4, 7, 5, 2), [Is].EqualTo("4,75 кОм (1%)"))
+        Assert.That(Nominal(2, 1, 0, 0, 1), [Is].EqualTo("100 Ом (1% или 2% или 5% или 10%)"))
     End Sub
 
     <Test>
@@ -96,6 +101,7 @@ Public Class SmdTests
         f.CboSMD2.SelectedItem = "R"
         Assert.That(MessageBoxCaption(Sub() f.CboSMD3.SelectedItem = "R"), [Is].EqualTo("Ошибка"))
         Assert.That(MessageBoxCaption(Sub() Nominal(1, 9, 7, "A")), [Is].EqualTo("RC-color"))
+        Assert.That(MessageBoxCaption(Sub() Nominal(1, 0, 0, "A")), [Is].EqualTo("RC-color"))
         Assert.That(f.TxtR.Text, [Is].EqualTo(""))
     End Sub
 
