@@ -1,5 +1,3 @@
-Imports System.Math
-Imports System.String
 Partial Public Class frmRC
     Inherits System.Windows.Forms.Form
 
