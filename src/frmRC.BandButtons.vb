@@ -1,5 +1,4 @@
 Partial Public Class frmRC
-    Inherits System.Windows.Forms.Form
 
     Public Sub Nadpis1()
         GroupBox5.Text = GroupBox5.Text & ", номинал"

@@ -1,5 +1,4 @@
 Partial Public Class frmRC
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' selItem is shared by the three digit lists and holds the last selection after LTrim, so the

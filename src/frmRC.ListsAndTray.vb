@@ -1,5 +1,4 @@
 Partial Public Class frmRC
-    Inherits System.Windows.Forms.Form
 
     Private Sub cboMno_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboMno.SelectedIndexChanged
         ' An error anywhere in the handler ends it silently at err_Click.

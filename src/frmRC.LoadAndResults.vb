@@ -1,5 +1,4 @@
 Partial Public Class frmRC
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Fields declared without As are Object and late-bound. Rezult holds first a search pattern

@@ -1,5 +1,4 @@
 Partial Class frmRC
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox0 As System.Windows.Forms.GroupBox

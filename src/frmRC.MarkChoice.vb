@@ -1,5 +1,4 @@
 Partial Public Class frmRC
-    Inherits Form
 
 #Region "!!!Выбор обозначения - Метки маркировки!!!"
     ''' <summary>

@@ -1,5 +1,4 @@
 Partial Public Class frmRC
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' These controls are declared WithEvents so that handlers using a Handles clause can attach to

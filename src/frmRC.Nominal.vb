@@ -1,5 +1,4 @@
 Partial Public Class frmRC
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' This computes the nominal from the current marks and writes it to the form. selDetal 10

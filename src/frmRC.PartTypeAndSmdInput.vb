@@ -1,5 +1,4 @@
 Partial Public Class frmRC
-    Inherits System.Windows.Forms.Form
 
     Private Sub LstTipDet_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LstTipDet.SelectedIndexChanged
         ' Set for every type first; type 4 replaces this tooltip in its Case branch, so this line

@@ -1,5 +1,4 @@
 Partial Public Class frmRC
-    Inherits System.Windows.Forms.Form
 
     Private Sub ButMarkPoNomSMD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButMarkPoNomSMD.Click
         Dim a, b As String

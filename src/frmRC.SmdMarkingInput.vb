@@ -1,5 +1,4 @@
 Partial Public Class frmRC
-    Inherits System.Windows.Forms.Form
 
     Private Sub TxtOprMarkPoNomSMD_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtOprMarkPoNomSMD.KeyPress
         ' A period is turned into a comma; keys outside the allowed set, except backspace, come

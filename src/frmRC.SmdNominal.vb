@@ -1,6 +1,5 @@
 Option Explicit On
 Partial Public Class frmRC
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Two-digit series for 10%, 5%, 2% and 1% below. Only the first two digits of a mantissa are

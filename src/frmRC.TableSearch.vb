@@ -1,5 +1,4 @@
 Partial Public Class frmRC
-    Inherits System.Windows.Forms.Form
 #Region "Поиск по таблицам по номерам цветных меток 5-полосные"
 #Region "Один вариант"
 #Region "5 полос"
