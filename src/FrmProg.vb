@@ -2,12 +2,10 @@ Partial Public Class FrmProg
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
-        Dim I1 As String
         ' The page is chosen by the first two characters of the selected tab's caption, so every
         ' caption must keep a distinct prefix; renaming a tab changes or drops its link.
-        I1 = Mid(TabControl1.SelectedTab.Text, 1, 2)
         ' A caption with no matching prefix opens nothing.
-        Select Case I1
+        Select Case Mid(TabControl1.SelectedTab.Text, 1, 2)
             Case "Tr"
                 Process.Start("http://www.vendorsite.example/transistors.htm")
             Case "LP"

@@ -277,9 +277,7 @@ SR5_110:    Rezult = Mid(d, MyPos - 1, 3)
                 Rmin = (R - stavka)
                 Rmax = (R + stavka)
             End If
-            Dim sDopyskMinMax$
-            sDopyskMinMax = "(" & Rmin & " - " & Rmax & ")" & edIzm
-            TxtR.Text = TxtR.Text & vbCrLf & sDopyskMinMax
+            TxtR.Text = TxtR.Text & vbCrLf & "(" & Rmin & " - " & Rmax & ")" & edIzm
         End If
         Exit Sub
 E:

@@ -20,7 +20,7 @@ Partial Public Class frmRC
         Dim Vrem As String 'Для избыточных показателей
 
         '----------------Сбрасываем переменную----------------------------
-        Vrem = CStr(0)
+        Vrem = "0"
 
         ' The erase flags are cleared on every call and set again only in the no-band
         ' branches. Each one is set before its Refresh, so it is already in place during the
@@ -240,18 +240,15 @@ Partial Public Class frmRC
                     ' and the text "^3". Indices 11 and 12 match no branch: Mno keeps its
                     ' earlier value and the labels show Vrem's reset text "0".
                     Mno = 10 ^ (Cifr2)
-                    Dim strsts As String = "^" & Cifr2
-                    Vrem = strsts
+                    Vrem = "^" & Cifr2
                 End If
                 If (nLabel6 = 8) Then
                     Mno = 0.01
-                    Dim strsts As String = CStr(Mno)
-                    Vrem = strsts
+                    Vrem = CStr(Mno)
                 End If
                 If (nLabel6 = 9) Then
                     Mno = 0.1
-                    Dim strsts As String = CStr(Mno)
-                    Vrem = strsts
+                    Vrem = CStr(Mno)
                 End If
                 If (nLabel6 = 10) Then MnoNet = True
                 LblCe_1.Text = Vrem
@@ -266,18 +263,15 @@ Partial Public Class frmRC
                     ' 10^8 and the text "^8". Indices 8 and 9 give 10^4 and 10^5 instead of
                     ' fractions.
                     Mno = 10 ^ (Cifr2 + 6)
-                    Dim strsts As String = "^" & CStr(Cifr2 + 6)
-                    Vrem = strsts
+                    Vrem = "^" & (Cifr2 + 6)
                 End If
                 If (nLabel6 = 8) Then
                     Mno = 10 ^ (4)
-                    Dim strsts As String = "^4"
-                    Vrem = strsts
+                    Vrem = "^4"
                 End If
                 If (nLabel6 = 9) Then
                     Mno = 10 ^ (5)
-                    Dim strsts As String = "^5"
-                    Vrem = strsts
+                    Vrem = "^5"
                 End If
                 If (nLabel6 = 10) Then MnoNet = True
                 LblCe_1.Text = Vrem
@@ -392,10 +386,10 @@ Partial Public Class frmRC
                 ' keeps its earlier value with MnoNet raised.
                 If nLabel6 < 10 Then
                     Mno = 10 ^ (nLabel6)
-                    LblR_2.Text = CStr("^" & nLabel6)
-                    LblR2_2.Text = CStr("^" & nLabel6)
-                    LblC_2.Text = CStr("^" & nLabel6)
-                    LblC2_2.Text = CStr("^" & nLabel6)
+                    LblR_2.Text = "^" & nLabel6
+                    LblR2_2.Text = "^" & nLabel6
+                    LblC_2.Text = "^" & nLabel6
+                    LblC2_2.Text = "^" & nLabel6
                 End If
                 If (nLabel6 = 11) Then
                     Mno = 0.1
@@ -586,10 +580,10 @@ Partial Public Class frmRC
                 MnoNet = False
                 If nLabel6 < 10 Then
                     Mno = 10 ^ (nLabel6)
-                    LblR_3.Text = CStr("^" & nLabel6)
-                    LblR2_3.Text = CStr("^" & nLabel6)
-                    LblC_3.Text = CStr("^" & nLabel6)
-                    LblC2_3.Text = CStr("^" & nLabel6)
+                    LblR_3.Text = "^" & nLabel6
+                    LblR2_3.Text = "^" & nLabel6
+                    LblC_3.Text = "^" & nLabel6
+                    LblC2_3.Text = "^" & nLabel6
                 End If
                 If (nLabel6 = 11) Then
                     Mno = 0.1

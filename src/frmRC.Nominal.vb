@@ -64,7 +64,6 @@ Partial Public Class frmRC
                         GoTo 222
                     End If
 
-                    R *= 1
                     ' Four-character examples: R102 gives 0.102, 1R02 gives 1.02 and 10R2 gives
                     ' 10.2. 102R gives 102 when selSMD is 0 and 10.2 when it is 2.
                     If MyPos = 1 Then
@@ -101,10 +100,10 @@ Partial Public Class frmRC
                     ' with a fixed scale. For the digits 4 and 7 they give 0,047, 0,47, 4,7 and
                     ' 47. Other digits keep mantis * 10^Stepen.
                     If selSMD = 2 Then
-                        If Stepen = 0 Then R = ("0,0" & ZnakSMD1 & ZnakSMD2) * 1
-                        If Stepen = 7 Then R = ("0," & ZnakSMD1 & ZnakSMD2) * 1
-                        If Stepen = 8 Then R = (ZnakSMD1 & "," & ZnakSMD2) * 1
-                        If Stepen = 9 Then R = (ZnakSMD1 & ZnakSMD2) * 1
+                        If Stepen = 0 Then R = "0,0" & ZnakSMD1 & ZnakSMD2
+                        If Stepen = 7 Then R = "0," & ZnakSMD1 & ZnakSMD2
+                        If Stepen = 8 Then R = ZnakSMD1 & "," & ZnakSMD2
+                        If Stepen = 9 Then R = ZnakSMD1 & ZnakSMD2
                     End If
                     GoTo 222
                 End If
@@ -119,19 +118,19 @@ Partial Public Class frmRC
                         ' 1001 gives 100. Digits 0 and 7 to 9 use the fixed scales below instead.
                         If Stepen < 7 And Stepen <> 0 Then Stepen = Stepen - 1
                         If ZnakSMD4 = "0" Then
-                            R = ("0,0" & ZnakSMD1 & ZnakSMD2 & ZnakSMD3) * 1
+                            R = "0,0" & ZnakSMD1 & ZnakSMD2 & ZnakSMD3
                             GoTo 222
                         End If
                         If Stepen = 7 Then
-                            R = ("0," & ZnakSMD1 & ZnakSMD2 & ZnakSMD3) * 1
+                            R = "0," & ZnakSMD1 & ZnakSMD2 & ZnakSMD3
                             GoTo 222
                         End If
                         If Stepen = 8 Then
-                            R = (ZnakSMD1 & "," & ZnakSMD2 & ZnakSMD3) * 1
+                            R = ZnakSMD1 & "," & ZnakSMD2 & ZnakSMD3
                             GoTo 222
                         End If
                         If Stepen = 9 Then
-                            R = (ZnakSMD1 & ZnakSMD2 & ZnakSMD3) * 1
+                            R = ZnakSMD1 & ZnakSMD2 & ZnakSMD3
                             GoTo 222
                         End If
                     End If

@@ -538,12 +538,10 @@ L0:
     End Sub
 
     Private Sub GroupBox5_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles GroupBox5.MouseMove
-        Dim LazyBoy As String
-        LazyBoy = ToolTip1.GetToolTip(GroupBox5)
         If ChkGost.Checked = False Then
             ' The tooltip is set only when empty, so repeated mouse moves do not reset it each
             ' time. Checking ChkGost clears it, and the next move while unchecked restores it.
-            If LazyBoy = "" Then
+            If ToolTip1.GetToolTip(GroupBox5) = "" Then
                 ToolTip1.SetToolTip(GroupBox5, "Чтобы скрыть те метки, которые не могут быть вместе" + vbCrLf + _
                 "с уже выбранными метками, поставьте флажок 'Скрывать" + vbCrLf + _
                 "цвета меток согласно ГОСТ'.")

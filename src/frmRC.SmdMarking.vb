@@ -31,7 +31,7 @@ Partial Public Class frmRC
 
         ' cif is searched for "," below, so this relies on CStr writing the fractional part with a
         ' comma.
-        If CboOm_mOm.Text = "Ом" Then cif = CStr(CDbl(TxtOprMarkPoNomSMD.Text) * 1.0) 'Здесь CDbl необходимо, чтобы правильно конвертировать дробную часть даже без указания 0 в целой части.
+        If CboOm_mOm.Text = "Ом" Then cif = CStr(CDbl(TxtOprMarkPoNomSMD.Text)) 'Здесь CDbl необходимо, чтобы правильно конвертировать дробную часть даже без указания 0 в целой части.
         If CboOm_mOm.Text = "кОм" Then cif = CStr(CDbl(TxtOprMarkPoNomSMD.Text) * 1000)
         If CboOm_mOm.Text = "МОм" Then cif = CStr(CDbl(TxtOprMarkPoNomSMD.Text) * 1000000)
         ' Mid returns an empty string past the end, so a short value such as "47" leaves Cifr3 and
@@ -58,7 +58,7 @@ Partial Public Class frmRC
 
         ' InStr matches a substring, so the value counts as present if its digits appear anywhere
         ' in a table string.
-        If InStr(1, Dop10, CStr(var), CompareMethod.Text) <= 0 And InStr(1, Dop5, CStr(var), CompareMethod.Text) <= 0 And InStr(1, Dop2, CStr(var), CompareMethod.Text) <= 0 And InStr(1, Dop1, CStr(var), CompareMethod.Text) <= 0 Then addition = "" & vbCrLf & "Данный номинал не обнаружен в таблицах допуска, поэтому результат скорее всего неверен. Отредактируйте введённый номинал."
+        If InStr(1, Dop10, CStr(var), CompareMethod.Text) <= 0 And InStr(1, Dop5, CStr(var), CompareMethod.Text) <= 0 And InStr(1, Dop2, CStr(var), CompareMethod.Text) <= 0 And InStr(1, Dop1, CStr(var), CompareMethod.Text) <= 0 Then addition = vbCrLf & "Данный номинал не обнаружен в таблицах допуска, поэтому результат скорее всего неверен. Отредактируйте введённый номинал."
 
         mantis = CInt(Cifr1)
         If lcif = 1 Then mantis = CInt(mantis & "0") 'Если число 0,X , то X умножаем на 10 в этой строке.

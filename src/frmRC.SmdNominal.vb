@@ -26,7 +26,7 @@ Partial Public Class frmRC
     Private Sub CboSMD4_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles CboSMD4.KeyPress
 
         ' Only_NumberA_F is given digits and "R" as the allowed characters for this field.
-        e.KeyChar = CChar(Only_NumberA_F(e.KeyChar, "1234567890R"))
+        e.KeyChar = Only_NumberA_F(e.KeyChar, "1234567890R")
 
     End Sub
 
@@ -109,9 +109,7 @@ Partial Public Class frmRC
 ErrorHandler:
             TxtStatus.Text = "" : abo = True : FrmAbout.Text = "Ошибка"
             FrmAbout.TextBoxDescription.Text = "Проверка результата: номинал не был найден в таблице групп допуска, находящуюся в памяти программы. Поэтому проверьте правильность введённого номинала или, возможно, что-то не было учтено в программе и считайте данный результат вычисления верным."
-            Dim FrmNew As System.Windows.Forms.Form
-            FrmNew = FrmAbout
-            FrmNew.Show()
+            FrmAbout.Show()
             Dopusk = ""
             GoTo L2
 ' All fifteen non-empty combinations are listed, so exactly one assignment fires.
