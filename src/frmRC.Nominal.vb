@@ -167,10 +167,10 @@ Partial Public Class frmRC
                 If selCboSMD3 = 8 Then selCboSMD3 = 1
                 If selCboSMD3 = 9 Then selCboSMD3 = 0
                 If selCboSMD3 = 10 Then selCboSMD3 = 3
-                Dim poweR As Integer
-                poweR = selCboSMD3 - 2
-                If selCboSMD3 = 11 Then poweR = -3
-                R = Rezult * 10 ^ poweR
+                Dim power As Integer
+                power = selCboSMD3 - 2
+                If selCboSMD3 = 11 Then power = -3
+                R = Rezult * 10 ^ power
             End If
 
 222:

@@ -18,9 +18,12 @@ Partial Public Class frmRC
     Dim mantis As Integer
     Dim Lmant As Integer
     ''' <summary>
-    ''' The index chosen in CboSMD3, and the nominal as text in ButMarkPoNomSMD_Click.
+    ''' The index chosen in CboSMD3.
     ''' </summary>
     Dim selCboSMD3 As Integer
+    ''' <summary>
+    ''' The nominal as text in ButMarkPoNomSMD_Click.
+    ''' </summary>
     Dim cif As String
 
     Private Sub CboSMD4_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles CboSMD4.KeyPress
@@ -56,14 +59,14 @@ Partial Public Class frmRC
     End Sub
     Public Sub msgRezultSMD()
         On Error GoTo ErrorHandler1
-        ' All four are Boolean: DA is 1%, DB is 10%, DC is 2%, DD is 5%.
-        Dim DA, DB, DC, DD As Boolean
+        ' Whether the mantissa is in the 1%, 10%, 2% and 5% series.
+        Dim InDop1, InDop10, InDop2, InDop5 As Boolean
         Dopusk = ""
         If selSMD = 1 Then  ' при 1 номиналах
-            DA = True
-            DB = False
-            DD = False
-            DC = False
+            InDop1 = True
+            InDop10 = False
+            InDop5 = False
+            InDop2 = False
             Dopusk = "(1%)"
         Else
             Lmant = Len(CStr(mantis))
@@ -75,35 +78,35 @@ Partial Public Class frmRC
             ' ****************************** Это для номинал допуска 10 %
             MyPos = InStr(1, Dop10_R4, " " & Rezult, CompareMethod.Text)
             If MyPos = 0 Then
-                DB = False
+                InDop10 = False
             Else
-                DB = True
+                InDop10 = True
             End If
             ' ****************************** Это для номинал допуска 5 %
             MyPos = InStr(1, Dop5_R4, " " & Rezult, CompareMethod.Text)
             If MyPos = 0 Then
-                DD = False
+                InDop5 = False
             Else
-                DD = True
+                InDop5 = True
             End If
             ' ****************************** Это для номинал допуска 2 %
             MyPos = InStr(1, Dop2_R4, " " & Rezult, CompareMethod.Text)
             If MyPos = 0 Then
-                DC = False
+                InDop2 = False
             Else
-                DC = True
+                InDop2 = True
             End If
             ' ****************************** Это для номинал допуска 1 %
 
             MyPos = InStr(1, Dop1_R4, " " & Rezult, CompareMethod.Text)
             If MyPos = 0 Then
-                DA = False
+                InDop1 = False
             Else
-                DA = True
+                InDop1 = True
             End If
 
             ' ****************************** Сообщение если ни одного номинала не найдено
-            If Not (DB = False And DD = False And DC = False And DA = False) Then GoTo L3
+            If Not (InDop10 = False And InDop5 = False And InDop2 = False And InDop1 = False) Then GoTo L3
 ' This is a plain label, not the On Error target. It is also reached from a failed three-digit
 ' lookup. The value is still shown afterwards, with an empty tolerance.
 ErrorHandler:
@@ -114,21 +117,21 @@ ErrorHandler:
             GoTo L2
 ' All fifteen non-empty combinations are listed, so exactly one assignment fires.
 L3:
-            If DA = False And DB = False And DD = False And DC = True Then Dopusk = "(2%)"
-            If DA = False And DB = False And DD = True And DC = False Then Dopusk = "(5%)"
-            If DA = False And DB = False And DD = True And DC = True Then Dopusk = "(5% или 2%)"
-            If DA = False And DB = True And DD = False And DC = False Then Dopusk = "(10%)"
-            If DA = False And DB = True And DD = False And DC = True Then Dopusk = "(10% или 2%)"
-            If DA = False And DB = True And DD = True And DC = False Then Dopusk = "(10% или 5%)"
-            If DA = False And DB = True And DD = True And DC = True Then Dopusk = "(10% или 5% или 2%)"
-            If DA = True And DB = False And DD = False And DC = False Then Dopusk = "(1%)"
-            If DA = True And DB = False And DD = False And DC = True Then Dopusk = "(1% или 2%)"
-            If DA = True And DB = False And DD = True And DC = False Then Dopusk = "(1% или 5%)"
-            If DA = True And DB = False And DD = True And DC = True Then Dopusk = "(1% или 2% или 5%)"
-            If DA = True And DB = True And DD = False And DC = False Then Dopusk = "(1% или 10%)"
-            If DA = True And DB = True And DD = False And DC = True Then Dopusk = "(1% или 2% или 10%)"
-            If DA = True And DB = True And DD = True And DC = False Then Dopusk = "(1% или 5% или 10%)"
-            If DA = True And DB = True And DD = True And DC = True Then Dopusk = "(1% или 2% или 5% или 10%)"
+            If InDop1 = False And InDop10 = False And InDop5 = False And InDop2 = True Then Dopusk = "(2%)"
+            If InDop1 = False And InDop10 = False And InDop5 = True And InDop2 = False Then Dopusk = "(5%)"
+            If InDop1 = False And InDop10 = False And InDop5 = True And InDop2 = True Then Dopusk = "(5% или 2%)"
+            If InDop1 = False And InDop10 = True And InDop5 = False And InDop2 = False Then Dopusk = "(10%)"
+            If InDop1 = False And InDop10 = True And InDop5 = False And InDop2 = True Then Dopusk = "(10% или 2%)"
+            If InDop1 = False And InDop10 = True And InDop5 = True And InDop2 = False Then Dopusk = "(10% или 5%)"
+            If InDop1 = False And InDop10 = True And InDop5 = True And InDop2 = True Then Dopusk = "(10% или 5% или 2%)"
+            If InDop1 = True And InDop10 = False And InDop5 = False And InDop2 = False Then Dopusk = "(1%)"
+            If InDop1 = True And InDop10 = False And InDop5 = False And InDop2 = True Then Dopusk = "(1% или 2%)"
+            If InDop1 = True And InDop10 = False And InDop5 = True And InDop2 = False Then Dopusk = "(1% или 5%)"
+            If InDop1 = True And InDop10 = False And InDop5 = True And InDop2 = True Then Dopusk = "(1% или 2% или 5%)"
+            If InDop1 = True And InDop10 = True And InDop5 = False And InDop2 = False Then Dopusk = "(1% или 10%)"
+            If InDop1 = True And InDop10 = True And InDop5 = False And InDop2 = True Then Dopusk = "(1% или 2% или 10%)"
+            If InDop1 = True And InDop10 = True And InDop5 = True And InDop2 = False Then Dopusk = "(1% или 5% или 10%)"
+            If InDop1 = True And InDop10 = True And InDop5 = True And InDop2 = True Then Dopusk = "(1% или 2% или 5% или 10%)"
 ' Two-digit results fall through here harmlessly, because the third-digit test below is false for
 ' them.
 L1:
@@ -137,7 +140,7 @@ L1:
                 Rezult = Mid(CStr(mantis), 1, 3)
                 MyPos = InStr(1, Dop1, " " & Rezult, CompareMethod.Text)
                 If MyPos = 0 Then
-                    DB = False
+                    InDop10 = False
                     GoTo ErrorHandler
                 Else
                     Dopusk = "(1%)"
