@@ -312,7 +312,4 @@ E:
                 Label6_10.Visible = True
         End Select
     End Sub
-
-#Region "Код конструктора форм Windows Forms "
-#End Region
 End Class
