@@ -98,7 +98,7 @@ Partial Public Class frmRC
                 If Cifr4 = "," Then Rezult = Cifr1 & Cifr2 & Cifr3 & "R"
             Else
                 If CDbl(cif) = 0 Then
-                    Rezult = "000" & " или 0" & " или 00"
+                    Rezult = "000 или 0 или 00"
                     GoTo met_1
                 End If
                 ' For example, 47 gives "47R или 470", 470 gives "470R или 471 или 4700", and 475
